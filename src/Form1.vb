@@ -1,0 +1,44 @@
+Public Class Form1
+
+    Private Sub KupacBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Validate()
+        Me.KupacBindingSource.EndEdit()
+        Me.KupacTableAdapter.Update(Me.BazaObjekti.Kupac)
+
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.KupacTableAdapter.Fill(Me.BazaObjekti.Kupac)
+        ' Show the last record after loading.
+        Me.KupacBindingSource.MoveLast()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' The new row exists only in memory until Snimi saves it.
+        Me.KupacBindingSource.AddNew()
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' Validate and EndEdit push the focused control's pending edit into the current row first;
+        ' without them Update would not save that edit.
+        Me.Validate()
+        Me.KupacBindingSource.EndEdit()
+        Me.KupacTableAdapter.Update(Me.BazaObjekti.Kupac)
+
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Me.KupacBindingSource.MovePrevious()
+
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Me.KupacBindingSource.MoveNext()
+
+    End Sub
+End Class
