@@ -444,6 +444,7 @@ Public Class BazaObjekti
             MyBase.Columns.Add(Me.columnDatum)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnKupacID}, true))
             Me.columnKupacID.AutoIncrement = true
+            Me.columnKupacID.AutoIncrementSeed = 1
             Me.columnKupacID.AllowDBNull = false
             Me.columnKupacID.Unique = true
             Me.columnIme.MaxLength = 50
@@ -804,3 +805,69 @@ Public Class BazaObjekti
         End Property
     End Class
 End Class
+
+Namespace BazaObjektiTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class KupacTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.Odbc.OdbcDataAdapter
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.Odbc.OdbcDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Dim dataDirectory As Object = If(Global.System.AppDomain.CurrentDomain.GetData("DataDirectory"), Global.System.AppDomain.CurrentDomain.BaseDirectory)
+            Dim connection As Global.System.Data.Odbc.OdbcConnection = New Global.System.Data.Odbc.OdbcConnection(Global.Predracuni.My.MySettings.Default.BazaKonekcija.Replace("|DataDirectory|", CType(dataDirectory,String)))
+            Me._adapter = New Global.System.Data.Odbc.OdbcDataAdapter("SELECT KupacID, Ime, Prezime, Telefon, Adresa, Mjesto, Drzava, Putanja, Cijena, Datum FROM Kupac", connection)
+            Me._adapter.InsertCommand = New Global.System.Data.Odbc.OdbcCommand("INSERT INTO Kupac (Ime, Prezime, Telefon, Adresa, Mjesto, Drzava, Putanja, Cijena, Datum) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)", connection)
+            Me._adapter.UpdateCommand = New Global.System.Data.Odbc.OdbcCommand("UPDATE Kupac SET Ime = ?, Prezime = ?, Telefon = ?, Adresa = ?, Mjesto = ?, Drzava = ?, Putanja = ?, Cijena = ?, Datum = ? WHERE KupacID = ?", connection)
+            For Each command As Global.System.Data.Odbc.OdbcCommand In New Global.System.Data.Odbc.OdbcCommand() {Me._adapter.InsertCommand, Me._adapter.UpdateCommand}
+                For Each column As String In New String() {"Ime", "Prezime", "Telefon", "Adresa", "Mjesto", "Drzava", "Putanja"}
+                    command.Parameters.Add(column, Global.System.Data.Odbc.OdbcType.NVarChar, 0, column)
+                Next
+                command.Parameters.Add("Cijena", Global.System.Data.Odbc.OdbcType.Double, 0, "Cijena")
+                command.Parameters.Add("Datum", Global.System.Data.Odbc.OdbcType.DateTime, 0, "Datum")
+            Next
+            Me._adapter.UpdateCommand.Parameters.Add("Original_KupacID", Global.System.Data.Odbc.OdbcType.Int, 0, "KupacID").SourceVersion = Global.System.Data.DataRowVersion.Original
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As BazaObjekti.KupacDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Overridable Function Update(ByVal dataTable As BazaObjekti.KupacDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+    End Class
+End Namespace

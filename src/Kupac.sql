@@ -1,0 +1,12 @@
+CREATE TABLE IF NOT EXISTS Kupac (
+    KupacID INTEGER PRIMARY KEY,
+    Ime VARCHAR(50),
+    Prezime VARCHAR(50),
+    Telefon VARCHAR(50),
+    Adresa VARCHAR(50),
+    Mjesto VARCHAR(50),
+    Drzava VARCHAR(50),
+    Putanja VARCHAR(255),
+    Cijena REAL,
+    Datum DATETIME
+);

@@ -1,0 +1,40 @@
+Imports Xunit
+
+Public Class Form1Tests
+    <Fact>
+    Public Sub StartShowsTheLastCustomer()
+        Baza.Make("Ana", "Željko")
+        Using form = Baza.Start()
+            Assert.Equal(2, form.BazaObjekti.Kupac.Count)
+            Assert.Equal("2", form.KupacIDTextBox.Text)
+            Assert.Equal("Željko", form.ImeTextBox.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SnimiSavesTheEditAndTheNewRow()
+        Baza.Make("Ana", "Boris")
+        Using form = Baza.Start()
+            form.BazaObjekti.Kupac.AddKupacRow("Cvita", "Kos", "01 234", "Ilica 1", "Zagreb", "Hrvatska", "", 9.5D, #3/4/2025#)
+            Baza.Type(form.PrezimeTextBox, "Horvat")
+            Baza.Click(form.Button2)
+        End Using
+        Dim kupac = Baza.Read()
+        Assert.Equal("Horvat", kupac.FindByKupacID(2).Prezime)
+        Assert.Equal("Cvita", kupac.FindByKupacID(3).Ime)
+        Assert.Equal(9.5D, kupac.FindByKupacID(3).Cijena)
+        Assert.Equal(#3/4/2025#, kupac.FindByKupacID(3).Datum)
+    End Sub
+
+    <Fact>
+    Public Sub NewCustomerSavedTwiceStaysOneRow()
+        Baza.Make()
+        Using form = Baza.Start()
+            Dim row = form.BazaObjekti.Kupac.AddKupacRow("Cvita", "Kos", "01 234", "Ilica 1", "Zagreb", "Hrvatska", "", 9.5D, #3/4/2025#)
+            Baza.Click(form.Button2)
+            row.Telefon = "099 111"
+            Baza.Click(form.Button2)
+        End Using
+        Assert.Equal("099 111", Assert.Single(Baza.Read()).Telefon)
+    End Sub
+End Class
