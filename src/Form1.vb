@@ -8,6 +8,8 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' A customer without a Datum shows today's date, and keeps Datum empty unless one is picked.
+        Me.DatumDateTimePicker.DataBindings("Value").NullValue = Date.Today
         Me.KupacTableAdapter.Fill(Me.BazaObjekti.Kupac)
         ' Show the last record after loading.
         Me.KupacBindingSource.MoveLast()
@@ -16,6 +18,8 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The new row exists only in memory until Snimi saves it.
         Me.KupacBindingSource.AddNew()
+        ' Show the new row, which AddNew puts at the end.
+        Me.KupacBindingSource.MoveLast()
 
     End Sub
 

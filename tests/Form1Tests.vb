@@ -37,4 +37,42 @@ Public Class Form1Tests
         End Using
         Assert.Equal("099 111", Assert.Single(Baza.Read()).Telefon)
     End Sub
+
+    <Fact>
+    Public Sub NoviKupacShowsANewCustomerThatSnimiSaves()
+        Baza.Make("Ana", "Boris")
+        Using form = Baza.Start()
+            Baza.Click(form.Button1)
+            Assert.Equal("3", form.KupacIDTextBox.Text)
+            Assert.Equal("", form.ImeTextBox.Text)
+            Baza.Type(form.ImeTextBox, "Cvita")
+            Baza.Type(form.PrezimeTextBox, "Kos")
+            Assert.Equal(2L, Baza.Execute("SELECT COUNT(*) FROM Kupac"))
+            Baza.Click(form.Button2)
+        End Using
+        Dim kupac = Baza.Read()
+        Assert.Equal("Boris", kupac.FindByKupacID(2).Ime)
+        Assert.Equal("Cvita", kupac.FindByKupacID(3).Ime)
+        Assert.Equal("Kos", kupac.FindByKupacID(3).Prezime)
+    End Sub
+
+    <Fact>
+    Public Sub BrowsingStepsThroughTheCustomersAndStopsAtTheEnds()
+        Baza.Make("Ana", "Boris")
+        Baza.Execute("INSERT INTO Kupac (Ime) VALUES (?)", "Cvita")
+        Using form = Baza.Start()
+            Baza.Click(form.Button4)
+            Assert.Equal("Cvita", form.ImeTextBox.Text)
+            Baza.Click(form.Button3)
+            Assert.Equal("Boris", form.ImeTextBox.Text)
+            Baza.Click(form.Button3)
+            Baza.Click(form.Button3)
+            Assert.Equal("Ana", form.ImeTextBox.Text)
+            Baza.Click(form.Button4)
+            Baza.Click(form.Button4)
+            Assert.Equal("3", form.KupacIDTextBox.Text)
+            Baza.Click(form.Button2)
+        End Using
+        Assert.True(Baza.Read().FindByKupacID(3).IsDatumNull())
+    End Sub
 End Class
