@@ -33,6 +33,23 @@ Public Class Form1
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Dim dialog As New OpenFileDialog
+        dialog.Filter = "Slike|*.bmp;*.gif;*.jpg;*.jpeg;*.png"
+        If dialog.ShowDialog() = DialogResult.OK Then
+            ' The path goes into the field and, through its binding, into the customer's row.
+            Me.PutanjaTextBox.Text = dialog.FileName
+            Me.PutanjaTextBox.DataBindings("Text").WriteValue()
+        End If
+
+    End Sub
+
+    Private Sub PutanjaTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PutanjaTextBox.TextChanged
+        ' Slika shows the picture whose path the customer on screen keeps in Putanja.
+        If IO.File.Exists(Me.PutanjaTextBox.Text) Then
+            Me.Slika.Image = Image.FromFile(Me.PutanjaTextBox.Text)
+        Else
+            Me.Slika.Image = Nothing
+        End If
 
     End Sub
 

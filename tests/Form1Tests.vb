@@ -1,3 +1,5 @@
+Imports System.Drawing
+Imports System.IO
 Imports Xunit
 
 Public Class Form1Tests
@@ -74,5 +76,22 @@ Public Class Form1Tests
             Baza.Click(form.Button2)
         End Using
         Assert.True(Baza.Read().FindByKupacID(3).IsDatumNull())
+    End Sub
+
+    <Fact>
+    Public Sub SlikaShowsThePictureOfTheCustomerOnScreen()
+        Dim picture = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".png")
+        Using bitmap As New Bitmap(7, 5)
+            bitmap.Save(picture, Imaging.ImageFormat.Png)
+        End Using
+        Baza.Make("Ana")
+        Baza.Execute("INSERT INTO Kupac (Ime, Putanja) VALUES (?, ?)", "Boris", picture)
+        Using form = Baza.Start()
+            Assert.Equal(New Size(7, 5), form.Slika.Image.Size)
+            Baza.Click(form.Button3)
+            Assert.Null(form.Slika.Image)
+            Baza.Click(form.Button4)
+            Assert.Equal(New Size(7, 5), form.Slika.Image.Size)
+        End Using
     End Sub
 End Class
