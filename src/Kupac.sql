@@ -1,3 +1,4 @@
+-- The table Kupac of Baza.db (SQLite through ODBC, in place of the Access database), as KupacDataTable declares it.
 CREATE TABLE IF NOT EXISTS Kupac (
     KupacID INTEGER PRIMARY KEY,
     Ime VARCHAR(50),

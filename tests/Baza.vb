@@ -32,7 +32,7 @@ Module Baza
 
     Public Function Read() As BazaObjekti.KupacDataTable
         Dim kupac As New BazaObjekti.KupacDataTable
-        Dim adapter As New BazaObjektiTableAdapters.KupacTableAdapter With {.ClearBeforeFill = True}
+        Dim adapter As New BazaObjektiTableAdapters.KupacTableAdapter
         adapter.Fill(kupac)
         Return kupac
     End Function
